@@ -1,5 +1,5 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks.Printing.PrintForm, which no registry serves here:
-' only the members the forms call. Print takes the image of the form's client area and prints it
+' only the members the forms call. Print takes the image of the form's client area from the screen and prints it
 ' through System.Drawing.Printing.
 Imports System.ComponentModel
 Imports System.Drawing
@@ -28,8 +28,11 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
 
         Public Sub Print(ByVal printForm As Form, ByVal printFormOption As PrintOption)
             Dim area As Size = printForm.ClientSize
+            Application.DoEvents()
             Using image As New Bitmap(area.Width, area.Height), document As New PrintDocument()
-                printForm.DrawToBitmap(image, New Rectangle(Point.Empty, area))
+                Using screen As Graphics = Graphics.FromImage(image)
+                    screen.CopyFromScreen(printForm.PointToScreen(Point.Empty), Point.Empty, area)
+                End Using
                 document.DocumentName = DocumentName
                 If PrinterSettings IsNot Nothing Then document.PrinterSettings = PrinterSettings
                 If PrintAction = PrintAction.PrintToFile Then
