@@ -12,6 +12,29 @@ Public Class MenuAndGapTests
         menu.Close()
     End Sub
 
+    <Fact>
+    Public Sub BackClosesEachWindowAndTheMenuOpensAFreshOne()
+        Dim menu As New Form1()
+        menu.Show()
+        For Each button In {menu.MenuCommand1, menu.MenuCommand2, menu.MenuCommand3, menu.MenuCommand4, menu.MenuCommand5, menu.MenuCommand6}
+            Dim first As Form = Nothing
+            CloseModal(AddressOf button.PerformClick,
+                Sub(window)
+                    first = window
+                    window.ActiveControl.Text = "1/2R"
+                    window.Controls.OfType(Of Button)().Single(Function(b) b.Text = "戻る").PerformClick()
+                End Sub)
+            Assert.True(first.IsDisposed)
+            CloseModal(AddressOf button.PerformClick,
+                Sub(window)
+                    Assert.NotSame(first, window)
+                    Assert.Equal("", window.ActiveControl.Text)
+                    window.Close()
+                End Sub)
+        Next
+        menu.Close()
+    End Sub
+
     Private Shared Function Gap(ByVal angle As String, ByVal bottom As String, ByVal slanted As String) As Form2
         Dim window As New Form2()
         window.Show()

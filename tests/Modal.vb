@@ -2,7 +2,10 @@
 
 ''' <summary>Runs a click that opens a modal window, and closes that window once it shows.</summary>
 Module Modal
-    ''' <summary>Returns the title of the modal window the click opened, Nothing if none.</summary>
+    ''' <summary>
+    ''' Returns the title of the modal window the click opened, Nothing if none. The window is handed to
+    ''' seen, which closes it, else it is closed here.
+    ''' </summary>
     Function CloseModal(ByVal click As Action, Optional ByVal seen As Action(Of Form) = Nothing) As String
         Dim title As String = Nothing
         Dim timer As New Timer() With {.Interval = 100}
@@ -12,8 +15,7 @@ Module Modal
                 If Not top.Modal Then Return
                 timer.Stop()
                 title = top.Text
-                If seen IsNot Nothing Then seen(top)
-                top.Close()
+                If seen Is Nothing Then top.Close() Else seen(top)
             End Sub
         timer.Start()
         click()
