@@ -63,4 +63,9 @@ Public Class MenuAndGapTests
         Assert.Equal("", window.GapSita.Text)
         window.Close()
     End Sub
+
+    <Fact>
+    Public Sub LogicOpensTheDocumentInWord()
+        Assert.True(ExecWord("KakoLogic.docx"))
+    End Sub
 End Class
