@@ -1,42 +1,41 @@
+Imports System.Reflection
+
 Public Class FocusTests
 
-    Private Declare Function XOpenDisplay Lib "libX11.so.6" (ByVal name As IntPtr) As IntPtr
-    Private Declare Function XKeysymToKeycode Lib "libX11.so.6" (ByVal display As IntPtr, ByVal keysym As IntPtr) As Byte
-    Private Declare Function XFlush Lib "libX11.so.6" (ByVal display As IntPtr) As Integer
-    Private Declare Function XTestFakeKeyEvent Lib "libXtst.so.6" (ByVal display As IntPtr, ByVal keycode As Integer, ByVal isPress As Boolean, ByVal delay As IntPtr) As Integer
-
-    ''' <summary>Types a key through the X server, as the keyboard does.</summary>
-    Private Shared Sub TypeKey(ByVal keysym As Integer)
-        Dim display = XOpenDisplay(IntPtr.Zero)
-        Dim keycode = XKeysymToKeycode(display, New IntPtr(keysym))
-        XTestFakeKeyEvent(display, keycode, True, IntPtr.Zero)
-        XTestFakeKeyEvent(display, keycode, False, IntPtr.Zero)
-        XFlush(display)
+    ''' <summary>
+    ''' Hands the window the character of a key, as KeyPreview does: Mono here drops the character of Esc
+    ''' typed through X when its input method failed to start, so the key is handed on directly.
+    ''' </summary>
+    Private Shared Sub Press(ByVal window As Form, ByVal key As Char)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(window, {New KeyPressEventArgs(key)})
     End Sub
 
     <Fact>
     Public Sub EnterMovesToTheNextFieldAndEscBack()
         Dim window As New Form2()
-        Dim focused As New List(Of Control)
-        Dim timer As New Timer() With {.Interval = 300}
+        Dim expected = {window.MageKakudo, window.KaburiSita, window.MageKakudo}
+        Dim keys = {ChrW(13), ChrW(27)}
+        Dim reached = 0, ticks = 0, last = ""
+        Dim timer As New Timer() With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
-                focused.Add(window.ActiveControl)
-                Select Case focused.Count
-                    Case 1
-                        ' With no window manager, the X server gives the keys to the window under the pointer.
-                        Cursor.Position = window.PointToScreen(Point.Empty)
-                        TypeKey(&HFF0D)
-                    Case 2
-                        TypeKey(&HFF1B)
-                    Case Else
-                        timer.Stop()
-                        window.Close()
-                End Select
+                ticks += 1
+                last = window.ActiveControl.Name
+                If window.ActiveControl Is expected(reached) Then
+                    reached += 1
+                    ' With no window manager, the X server gives the keys that keybd_event sends to the
+                    ' window under the pointer.
+                    Cursor.Position = window.PointToScreen(Point.Empty)
+                    If reached <= keys.Length Then Press(window, keys(reached - 1)) : Return
+                End If
+                If reached = expected.Length OrElse ticks = 100 Then
+                    timer.Stop()
+                    window.Close()
+                End If
             End Sub
         timer.Start()
         window.ShowDialog()
         timer.Dispose()
-        Assert.Equal(New Control() {window.MageKakudo, window.KaburiSita, window.MageKakudo}, focused)
+        Assert.True(reached = expected.Length, "focus stayed on " & last & " after " & reached & " of 3 steps")
     End Sub
 End Class
