@@ -28,6 +28,7 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
 
         Public Sub Print(ByVal printForm As Form, ByVal printFormOption As PrintOption)
             Dim area As Size = printForm.ClientSize
+            ' Lets the window finish drawing its fields before their image is taken from the screen.
             Application.DoEvents()
             Using image As New Bitmap(area.Width, area.Height), document As New PrintDocument()
                 Using screen As Graphics = Graphics.FromImage(image)
@@ -39,7 +40,6 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
                     document.PrinterSettings.PrintToFile = True
                     document.PrinterSettings.PrintFileName = PrintFileName
                 End If
-                document.PrintController = New StandardPrintController()
                 AddHandler document.PrintPage, Sub(sender, e) e.Graphics.DrawImage(image, e.MarginBounds.Location)
                 document.Print()
             End Using
