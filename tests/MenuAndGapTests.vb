@@ -65,6 +65,16 @@ Public Class MenuAndGapTests
     End Sub
 
     <Fact>
+    Public Sub GapClearEmptiesEveryFieldAndFocusesTheFirst()
+        Dim window = Gap("120", "10", "20")
+        window.ActiveControl = window.KaburiNaname
+        window.F2Command3.PerformClick()
+        Assert.Equal({"", "", "", "", ""}, {window.MageKakudo.Text, window.KaburiSita.Text, window.KaburiNaname.Text, window.GapSita.Text, window.GapNaname.Text})
+        Assert.Same(window.MageKakudo, window.ActiveControl)
+        window.Close()
+    End Sub
+
+    <Fact>
     Public Sub LogicOpensTheDocumentInWord()
         Assert.True(ExecWord("KakoLogic.docx"))
     End Sub
