@@ -4,11 +4,11 @@ Imports Microsoft.VisualBasic.Compatibility.VB6
 Public Class PolygonTests
 
     ''' <summary>Fills in one order as a user does: the size chosen from its list, then each side.</summary>
-    Private Shared Sub Order(ByVal number As TextBox, ByVal size As ComboBox, ByVal count As TextBox, ByVal sides As TextBox, ByVal lengths As TextBoxArray, ByVal angles As TextBoxArray, ByVal sizeName As String, ByVal length As String, ByVal angle As String, ByVal filled As Integer, Optional ByVal sideCount As Integer = 0)
+    Private Shared Sub Order(ByVal number As TextBox, ByVal size As ComboBox, ByVal count As TextBox, ByVal sides As TextBox, ByVal lengths As TextBoxArray, ByVal angles As TextBoxArray, ByVal sizeName As String, ByVal length As String, ByVal angle As String, ByVal filled As Integer)
         number.Text = "1"
         size.SelectedItem = sizeName
         count.Text = "10"
-        sides.Text = CStr(If(sideCount = 0, filled, sideCount))
+        sides.Text = CStr(filled)
         For side As Short = 1 To filled
             lengths(side).Text = length
             angles(side).Text = angle
@@ -119,45 +119,42 @@ Public Class PolygonTests
         Return texts.ToArray()
     End Function
 
+    ''' <summary>Computes, moves the focus away, clears: every field is empty and the focus is on the first.</summary>
+    Private Shared Sub AssertClearEmpties(ByVal window As Form, ByVal calculate As Button, ByVal clear As Button, ByVal first As TextBox, ByVal other As TextBox, ByVal fieldCount As Integer)
+        calculate.PerformClick()
+        window.ActiveControl = other
+        clear.PerformClick()
+        Assert.Equal(fieldCount, Fields(window).Length)
+        Assert.All(Fields(window), Sub(text) Assert.Equal("", text))
+        Assert.Same(first, window.ActiveControl)
+        window.Close()
+    End Sub
+
     <Fact>
     Public Sub ClearEmptiesEveryFieldOfEveryOrder()
         Dim polygon5 = PolygonTests.Polygon5()
-        polygon5.F6Command1.PerformClick()
-        polygon5.ActiveControl = polygon5.Honsu2
-        polygon5.F6Command3.PerformClick()
-        Assert.Equal(26 * 3, Fields(polygon5).Length)
-        Assert.All(Fields(polygon5), Sub(text) Assert.Equal("", text))
-        Assert.Same(polygon5.IraiNo1, polygon5.ActiveControl)
-        polygon5.Close()
+        AssertClearEmpties(polygon5, polygon5.F6Command1, polygon5.F6Command3, polygon5.IraiNo1, polygon5.Honsu2, 26 * 3)
         Dim polygon8 = PolygonTests.Polygon8()
-        polygon8.F7Command1.PerformClick()
-        polygon8.ActiveControl = polygon8.Honsu2
-        polygon8.F7Command3.PerformClick()
-        Assert.Equal(38 * 2, Fields(polygon8).Length)
-        Assert.All(Fields(polygon8), Sub(text) Assert.Equal("", text))
-        Assert.Same(polygon8.IraiNo1, polygon8.ActiveControl)
-        polygon8.Close()
+        AssertClearEmpties(polygon8, polygon8.F7Command1, polygon8.F7Command3, polygon8.IraiNo1, polygon8.Honsu2, 38 * 2)
+    End Sub
+
+    ''' <summary>Leaves each box with only a caret, moves away and back: entering it selects its whole text.</summary>
+    Private Shared Sub AssertEntrySelects(ByVal window As Form, ByVal elsewhere As TextBox, ByVal boxes As TextBox())
+        For Each box In boxes
+            window.ActiveControl = box
+            box.Select(1, 0)
+            window.ActiveControl = elsewhere
+            window.ActiveControl = box
+            Assert.Equal(box.Text, box.SelectedText)
+        Next
+        window.Close()
     End Sub
 
     <Fact>
     Public Sub EnteringAFieldOfAControlArraySelectsItsText()
         Dim polygon5 = PolygonTests.Polygon5()
-        For Each box In {polygon5.HenNagasa1(2), polygon5.HenNagasa2(3), polygon5.HenNagasa3(5), polygon5.NaiKakudo1(1), polygon5.NaiKakudo2(2), polygon5.NaiKakudo3(4)}
-            polygon5.ActiveControl = box
-            box.Select(1, 0)
-            polygon5.ActiveControl = polygon5.IraiNo1
-            polygon5.ActiveControl = box
-            Assert.Equal(box.Text, box.SelectedText)
-        Next
-        polygon5.Close()
+        AssertEntrySelects(polygon5, polygon5.IraiNo1, {polygon5.HenNagasa1(2), polygon5.HenNagasa2(3), polygon5.HenNagasa3(5), polygon5.NaiKakudo1(1), polygon5.NaiKakudo2(2), polygon5.NaiKakudo3(4)})
         Dim polygon8 = PolygonTests.Polygon8()
-        For Each box In {polygon8.HenNagasa1(8), polygon8.HenNagasa2(1), polygon8.NaiKakudo1(5), polygon8.NaiKakudo2(6)}
-            polygon8.ActiveControl = box
-            box.Select(1, 0)
-            polygon8.ActiveControl = polygon8.IraiNo1
-            polygon8.ActiveControl = box
-            Assert.Equal(box.Text, box.SelectedText)
-        Next
-        polygon8.Close()
+        AssertEntrySelects(polygon8, polygon8.IraiNo1, {polygon8.HenNagasa1(8), polygon8.HenNagasa2(1), polygon8.NaiKakudo1(5), polygon8.NaiKakudo2(6)})
     End Sub
 End Class
