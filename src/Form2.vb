@@ -22,7 +22,7 @@ Friend Class Form2
     '計算ボタン
     'Assamble 2-7
 
-    If Val(MageKakudo.Text) = 0 Or Val(KaburiSita.Text) = 0 Or Val(KaburiNaname.Text) = 0 Then
+    If Val(MageKakudo.Text) = 0 Or Val(KaburiSita.Text) = 0 Or Val(KaburiNaname.Text) = 0 Or Not IsNumeric(MageKakudo.Text) Or Not IsNumeric(KaburiSita.Text) Or Not IsNumeric(KaburiNaname.Text) Then
       MsgBox("入力値が正しくありません", , "入力チェック")
       Exit Sub
     End If

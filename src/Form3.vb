@@ -21,8 +21,9 @@ Friend Class Form3
     Private Sub F3Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles F3Command1.Click
         Dim Kakudo90, Tate2
         ' And binds tighter than Or, so this rejects a zero angle, a zero height, or both sides
-        ' zero. Val gives 0 for non-numeric text, so that is rejected too.
-        If Val(Kakudo.Text) = 0 Or Val(Tate.Text) = 0 Or Val(YokoLong.Text) = 0 And Val(YokoShort.Text) = 0 Then
+        ' zero. Val gives 0 for non-numeric text, so that is rejected too, and so is a number
+        ' with other characters after it in the angle, the height or the side that is used.
+        If Val(Kakudo.Text) = 0 Or Val(Tate.Text) = 0 Or Val(YokoLong.Text) = 0 And Val(YokoShort.Text) = 0 Or Not IsNumeric(Kakudo.Text) Or Not IsNumeric(Tate.Text) Or Not IsNumeric(IIf(Val(YokoShort.Text) <> 0, YokoShort.Text, YokoLong.Text)) Then
             MsgBox("入力値が正しくありません", , "入力チェック") : Exit Sub
         End If
         ' When both sides are filled in, the short side wins and the long side is overwritten.
@@ -42,6 +43,8 @@ Friend Class Form3
         ' "####" rounds to a whole number, and a zero result shows as blank.
         YokoLong.Text = CDbl(YokoLong.Text).ToString("####")
         YokoShort.Text = CDbl(YokoShort.Text).ToString("####")
+        ' A side worked out from the other side and the offset must not come out negative.
+        If Val(YokoLong.Text) < 0 Or Val(YokoShort.Text) < 0 Then MsgBox("入力値が正しくありません", , "入力チェック") : Exit Sub
         Tate2 = CDbl(Tate2).ToString("####.####")
         Nagasa1.Text = YokoShort.Text
         Nagasa2.Text = Tate2

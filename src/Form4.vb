@@ -41,8 +41,9 @@ Partial Friend Class Form4
         Dim Kairi As Double
 
         ' And binds tighter than Or, so input is rejected when the angle is zero, the height is
-        ' zero, or both edges are zero. Val reads non-numeric text as 0.
-        If Val(Kakudo.Text) = 0 Or Val(Tate.Text) = 0 Or Val(Teihen.Text) = 0 And Val(Chohen.Text) = 0 Then
+        ' zero, or both edges are zero. Val reads non-numeric text as 0. A number with other
+        ' characters after it in the angle or in the edge that is used is rejected too.
+        If Val(Kakudo.Text) = 0 Or Val(Tate.Text) = 0 Or Val(Teihen.Text) = 0 And Val(Chohen.Text) = 0 Or Not IsNumeric(Kakudo.Text) Or Not IsNumeric(IIf(Val(Chohen.Text) <> 0, Chohen.Text, Teihen.Text)) Then
             MsgBox("入力値が正しくありません", , "入力チェック")
             Exit Sub
         End If
@@ -61,7 +62,7 @@ Partial Friend Class Form4
         Else
             Supeisi = Val(Tate.Text) / Math.Sin(Val(Kakudo.Text) * 3.1416 / 180)
             Mizo = Val(Tate.Text) / Math.Tan(Val(Kakudo.Text) * 3.1416 / 180)
-            Chohen.Text = CStr(Val(Teihen.Text) - Mizo)
+            Chohen.Text = CStr(CDbl(Teihen.Text) - Mizo)
             Saisyo = 180 - Val(Kakudo.Text)
             Saidai = CDbl(Kakudo.Text)
             Kairi = 90
@@ -70,6 +71,11 @@ Partial Friend Class Form4
         ' next calculation starts from those rounded values.
         Teihen.Text = CDbl(Teihen.Text).ToString("####")
         Chohen.Text = CDbl(Chohen.Text).ToString("####")
+        ' An edge worked out from the other edge and the offset must not come out negative.
+        If Val(Teihen.Text) < 0 Or Val(Chohen.Text) < 0 Then
+            MsgBox("入力値が正しくありません", , "入力チェック")
+            Exit Sub
+        End If
         ' Rounds the slanted side to four decimals by way of the string.
         Supeisi = CDbl(Supeisi.ToString("####.####"))
         Nagasa1.Text = Teihen.Text

@@ -103,14 +103,14 @@ Friend Class Form5
 				' two stay in step.
 				Stopper2.Text = Val(Stopper1.Text) - Temp4 - Temp1
 				Stopper3.Text = TempJGLRD / 2 + TempJGRD + Temp9 + Temp2 + Temp3
-				Tate.Text = CDbl(Tate.Text).ToString("####")
+				Tate.Text = Val(Tate.Text).ToString("####")
 				Stopper1.Text = CDbl(Stopper1.Text).ToString("####.####")
 				Stopper2.Text = CDbl(Stopper2.Text).ToString("####.####")
 				Stopper3.Text = CDbl(Stopper3.Text).ToString("####.####")
 			End If
-			' Haba must be a plain number here. Val accepted a leading number, but CDbl needs the
-			' whole text. "####" rounds it to a whole number, and a result of 0 shows as empty.
-			Haba.Text = CDbl(Haba.Text).ToString("####")
+			' Haba is read with Val, as in the calculation, so it shows the number that was used.
+			' "####" rounds it to a whole number, and a result of 0 shows as empty.
+			Haba.Text = Val(Haba.Text).ToString("####")
 			Setudan.Text = CDbl(Setudan.Text).ToString("####.####")
 			Nippou.Text = CDbl(Nippou.Text).ToString("####.####")
 		End If

@@ -46,7 +46,7 @@ Partial Friend Class Form6
 			'
 			'入力チェック
 			'
-			If Val(IraiNo1.Text) = 0 Or Size1.Text = "" Or Val(SitenKei1.Text) = 0 Or Val(Honsu1.Text) = 0 Or Val(HenKazu1.Text) = 0 Then
+			If Val(IraiNo1.Text) = 0 Or Size1.Text = "" Or Val(SitenKei1.Text) = 0 Or Val(Honsu1.Text) = 0 Or Val(HenKazu1.Text) = 0 Or Not IsNumeric(SitenKei1.Text) Or Not IsNumeric(HenKazu1.Text) Or Val(HenKazu1.Text) > 5 Then
 				MsgBox("入力値が正しくありません", MsgBoxStyle.OkOnly, "入力チェック")
 				' Leaving here also skips orders 2 and 3, even if their inputs are filled in.
 				Exit Sub
@@ -54,7 +54,7 @@ Partial Friend Class Form6
 			' Only the first HenKazu1 sides are checked. A zero or empty length or angle in any of
 			' them stops the whole calculation.
 			For IX = 1 To CInt(HenKazu1.Text)
-				If Val(HenNagasa1(IX).Text) = 0 Or Val(NaiKakudo1(IX).Text) = 0 Then
+				If Val(HenNagasa1(IX).Text) = 0 Or Val(NaiKakudo1(IX).Text) = 0 Or Not IsNumeric(HenNagasa1(IX).Text) Or Not IsNumeric(NaiKakudo1(IX).Text) Then
 					MsgBox("辺の数だけ正しく入力してください", MsgBoxStyle.OkOnly, "入力チェック")
 					Exit Sub
 				End If
@@ -90,7 +90,7 @@ Partial Friend Class Form6
 				MageKakudo1(IX).Text = CStr(180 - CDbl(NaiKakudo1(IX).Text))
 				' The angle is rounded to one decimal and written back to the box. The lines below
 				' read that text, so the calculation uses the value shown on screen.
-				MageKakudo1(IX).Text = CDbl(MageKakudo1(IX).Text).ToString("####.#")
+				MageKakudo1(IX).Text = CDbl(MageKakudo1(IX).Text).ToString("0.#")
 				' The tangent length is tan(half the bend angle) × (L/2 + d), with π taken as
 				' 3.1416. For a bend of 90, L = 40 and d = 13, that is 1 × 33 = 33.
 				Tan1(IX) = Math.Tan(CDbl(MageKakudo1(IX).Text) / 2 * 3.1416 / 180) * (L / 2 + d)
@@ -141,14 +141,14 @@ Partial Friend Class Form6
 			'
 			'入力チェック
 			'
-			If Val(IraiNo2.Text) = 0 Or Size2.Text = "" Or Val(SitenKei2.Text) = 0 Or Val(Honsu2.Text) = 0 Or Val(HenKazu2.Text) = 0 Then
+			If Val(IraiNo2.Text) = 0 Or Size2.Text = "" Or Val(SitenKei2.Text) = 0 Or Val(Honsu2.Text) = 0 Or Val(HenKazu2.Text) = 0 Or Not IsNumeric(SitenKei2.Text) Or Not IsNumeric(HenKazu2.Text) Or Val(HenKazu2.Text) > 5 Then
 				' Order 1's results are already on screen when this exits, and order 3 is not
 				' calculated.
 				MsgBox("入力値が正しくありません", MsgBoxStyle.OkOnly, "入力チェック")
 				Exit Sub
 			End If
 			For IX = 1 To CInt(HenKazu2.Text)
-				If (Val(HenNagasa2(IX).Text) = 0 Or Val(NaiKakudo2(IX).Text) = 0) Then
+				If (Val(HenNagasa2(IX).Text) = 0 Or Val(NaiKakudo2(IX).Text) = 0 Or Not IsNumeric(HenNagasa2(IX).Text) Or Not IsNumeric(NaiKakudo2(IX).Text)) Then
 					MsgBox("辺の数だけ正しく入力してください", MsgBoxStyle.OkOnly, "入力チェック")
 					Exit Sub
 				End If
@@ -181,7 +181,7 @@ Partial Friend Class Form6
 			For IX = 1 To CInt(HenKazu2.Text)
 				' These are the same steps as order 1, applied to the order 2 fields.
 				MageKakudo2(IX).Text = CStr(180 - CDbl(NaiKakudo2(IX).Text))
-				MageKakudo2(IX).Text = CDbl(MageKakudo2(IX).Text).ToString("####.#")
+				MageKakudo2(IX).Text = CDbl(MageKakudo2(IX).Text).ToString("0.#")
 				Tan2(IX) = Math.Tan(CDbl(MageKakudo2(IX).Text) / 2 * 3.1416 / 180) * (L / 2 + d)
 				Kokei2(IX) = (CDbl(MageKakudo2(IX).Text) * 3.1416 * (L + d)) / 360
 			Next IX
@@ -217,12 +217,12 @@ Partial Friend Class Form6
 			'
 			'入力チェック
 			'
-			If Val(IraiNo3.Text) = 0 Or Size3.Text = "" Or Val(SitenKei3.Text) = 0 Or Val(Honsu3.Text) = 0 Or Val(HenKazu3.Text) = 0 Then
+			If Val(IraiNo3.Text) = 0 Or Size3.Text = "" Or Val(SitenKei3.Text) = 0 Or Val(Honsu3.Text) = 0 Or Val(HenKazu3.Text) = 0 Or Not IsNumeric(SitenKei3.Text) Or Not IsNumeric(HenKazu3.Text) Or Val(HenKazu3.Text) > 5 Then
 				MsgBox("入力値が正しくありません", MsgBoxStyle.OkOnly, "入力チェック")
 				Exit Sub
 			End If
 			For IX = 1 To CInt(HenKazu3.Text)
-				If (Val(HenNagasa3(IX).Text) = 0 Or Val(NaiKakudo3(IX).Text) = 0) Then
+				If (Val(HenNagasa3(IX).Text) = 0 Or Val(NaiKakudo3(IX).Text) = 0 Or Not IsNumeric(HenNagasa3(IX).Text) Or Not IsNumeric(NaiKakudo3(IX).Text)) Then
 					MsgBox("辺の数だけ正しく入力してください", MsgBoxStyle.OkOnly, "入力チェック")
 					Exit Sub
 				End If
@@ -255,7 +255,7 @@ Partial Friend Class Form6
 			For IX = 1 To CInt(HenKazu3.Text)
 				' These are the same steps as order 1, applied to the order 3 fields.
 				MageKakudo3(IX).Text = CStr(180 - CDbl(NaiKakudo3(IX).Text))
-				MageKakudo3(IX).Text = CDbl(MageKakudo3(IX).Text).ToString("####.#")
+				MageKakudo3(IX).Text = CDbl(MageKakudo3(IX).Text).ToString("0.#")
 				Tan3(IX) = Math.Tan(CDbl(MageKakudo3(IX).Text) / 2 * 3.1416 / 180) * (L / 2 + d)
 				Kokei3(IX) = (CDbl(MageKakudo3(IX).Text) * 3.1416 * (L + d)) / 360
 			Next IX

@@ -42,13 +42,13 @@ Partial Friend Class Form7
 
         ‘工事数量入力チェック（入力漏れのとき）
         If Not Val(IraiNo1.Text) = 0 Then '‘依頼Noの入力がないとき実行しない
-            If Val(IraiNo1.Text) = 0 Or Size1.Text = "" Or Val(SitenKei1.Text) = 0 Or Val(Honsu1.Text) = 0 Or Val(HenKazu1.Text) = 0 Then
+            If Val(IraiNo1.Text) = 0 Or Size1.Text = "" Or Val(SitenKei1.Text) = 0 Or Val(Honsu1.Text) = 0 Or Val(HenKazu1.Text) = 0 Or Not IsNumeric(SitenKei1.Text) Or Not IsNumeric(HenKazu1.Text) Or Val(HenKazu1.Text) > 8 Then
                 MsgBox("入力値が正しくありません", MsgBoxStyle.OkOnly, "入力チェック")
                 ' An input error here also stops the second order from being calculated.
                 Exit Sub
             End If
             For i = 1 To CInt(HenKazu1.Text)
-                If Val(HenNagasa1(i).Text) = 0 Or Val(NaiKakudo1(i).Text) = 0 Then
+                If Val(HenNagasa1(i).Text) = 0 Or Val(NaiKakudo1(i).Text) = 0 Or Not IsNumeric(HenNagasa1(i).Text) Or Not IsNumeric(NaiKakudo1(i).Text) Then
                     MsgBox("辺の数だけ正しく入力してください", MsgBoxStyle.OkOnly, "入力チェック")
                     Exit Sub
                 End If
@@ -119,13 +119,13 @@ Partial Friend Class Form7
 
         '‘工事数量入力チェック（入力漏れのとき）
         If Not Val(IraiNo2.Text) = 0 Then '‘依頼Noの入力がないとき実行しない
-            If Val(IraiNo2.Text) = 0 Or Size2.Text = "" Or Val(SitenKei2.Text) = 0 Or Val(Honsu2.Text) = 0 Or Val(HenKazu2.Text) = 0 Then
+            If Val(IraiNo2.Text) = 0 Or Size2.Text = "" Or Val(SitenKei2.Text) = 0 Or Val(Honsu2.Text) = 0 Or Val(HenKazu2.Text) = 0 Or Not IsNumeric(SitenKei2.Text) Or Not IsNumeric(HenKazu2.Text) Or Val(HenKazu2.Text) > 8 Then
                 MsgBox("入力値が正しくありません", MsgBoxStyle.OkOnly, "入力チェック")
                 Exit Sub
             End If
 
             For i = 1 To CInt(HenKazu2.Text)
-                If Val(HenNagasa2(i).Text) = 0 Or Val(NaiKakudo2(i).Text) = 0 Then
+                If Val(HenNagasa2(i).Text) = 0 Or Val(NaiKakudo2(i).Text) = 0 Or Not IsNumeric(HenNagasa2(i).Text) Or Not IsNumeric(NaiKakudo2(i).Text) Then
                     MsgBox("辺の数だけ正しく入力してください", MsgBoxStyle.OkOnly, "入力チェック")
                     Exit Sub
                 End If
@@ -429,6 +429,7 @@ Module Module1
         WordApp = CreateObject("Word.Application")
         ' para is appended as it is, so a path that contains spaces needs its own quotes.
         Shell(WordApp.Path & "\winword.exe " & para, vbNormalFocus)
+        WordApp.Quit()
 
         If Err.Number <> 0 Then
             ExecWord = False

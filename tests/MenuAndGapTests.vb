@@ -56,10 +56,12 @@ Public Class MenuAndGapTests
         window.Close()
     End Sub
 
-    <Fact>
-    Public Sub GapWithAnEmptyFieldShowsTheInputCheck()
+    <Theory>
+    <InlineData("10", "")>
+    <InlineData("10mm", "10")>
+    Public Sub GapWithAFieldThatIsNoNumberShowsTheInputCheck(ByVal bottom As String, ByVal slanted As String)
         Dim window As Form2 = Nothing
-        Assert.Equal("入力チェック", CloseModal(Sub() window = Gap("90", "10", "")))
+        Assert.Equal("入力チェック", CloseModal(Sub() window = Gap("90", bottom, slanted)))
         Assert.Equal("", window.GapSita.Text)
         window.Close()
     End Sub

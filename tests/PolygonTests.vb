@@ -109,6 +109,43 @@ Public Class PolygonTests
         polygon8.Close()
     End Sub
 
+    ''' <summary>Sets one field, calculates: the input check shows and each order's cut length is as given.</summary>
+    Private Shared Sub AssertInputCheck(ByVal field As TextBox, ByVal text As String, ByVal calculate As Button, ByVal cuts As Label(), ByVal expected As String())
+        Dim before = field.Text
+        field.Text = text
+        Array.ForEach(cuts, Sub(cut) cut.Text = "")
+        Assert.Equal("入力チェック", CloseModal(AddressOf calculate.PerformClick))
+        Assert.Equal(expected, cuts.Select(Function(cut) cut.Text))
+        field.Text = before
+    End Sub
+
+    <Fact>
+    Public Sub TooManySidesOrANumberWithAUnitShowsTheInputCheck()
+        Dim polygon5 = PolygonTests.Polygon5()
+        Dim cuts5 = {polygon5.SetudanNagasa1, polygon5.SetudanNagasa2, polygon5.SetudanNagasa3}
+        AssertInputCheck(polygon5.HenKazu3, "6", polygon5.F6Command1, cuts5, {"920", "708", ""})
+        AssertInputCheck(polygon5.HenNagasa2(2), "300mm", polygon5.F6Command1, cuts5, {"920", "", ""})
+        AssertInputCheck(polygon5.SitenKei1, "36.2mm", polygon5.F6Command1, cuts5, {"", "", ""})
+        polygon5.Close()
+        Dim polygon8 = PolygonTests.Polygon8()
+        Dim cuts8 = {polygon8.SetudanNagasa1, polygon8.SetudanNagasa2}
+        AssertInputCheck(polygon8.HenKazu1, "9", polygon8.F7Command1, cuts8, {"", ""})
+        AssertInputCheck(polygon8.HenKazu2, "9", polygon8.F7Command1, cuts8, {"1159", ""})
+        AssertInputCheck(polygon8.HenKazu1, "8本", polygon8.F7Command1, cuts8, {"", ""})
+        AssertInputCheck(polygon8.NaiKakudo2(3), "120度", polygon8.F7Command1, cuts8, {"1159", ""})
+        polygon8.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AStraightCornerOfThePolygon5BendsByZero()
+        Dim window = Polygon5()
+        window.NaiKakudo1(2).Text = "180"
+        window.F6Command1.PerformClick()
+        Assert.Equal({"90", "0", "90", "90"}, Texts(window.MageKakudo1, 4))
+        Assert.Equal("940", window.SetudanNagasa1.Text)
+        window.Close()
+    End Sub
+
     ''' <summary>Every text box and combo box, and every label that a calculation fills.</summary>
     Private Shared Function Fields(ByVal parent As Control) As String()
         Dim texts As New List(Of String)

@@ -78,9 +78,11 @@ Public Class ShapeTests
     <Theory>
     <InlineData("D10", "300", "200", "100", "899.4824", "957.08", "736.297", "556.2115", "421.126")>
     <InlineData("D13", "300", "200", "100", "881.8555", "957.08", "714.5603", "540.565", "410.0698")>
+    <InlineData("D10", "300mm", "200mm", "100", "899.4824", "957.08", "736.297", "556.2115", "421.126")>
     Public Sub HalfRoundOfQuarterRComputesCutLengthAndStoppers(ByVal size As String, ByVal width As String, ByVal height As String, ByVal radius As String, ByVal cut As String, ByVal daily As String, ByVal stopper1 As String, ByVal stopper2 As String, ByVal stopper3 As String)
         Dim window = HalfRound("1/4R", size, width, height, radius)
         Assert.Equal({cut, daily, stopper1, stopper2, stopper3}, {window.Setudan.Text, window.Nippou.Text, window.Stopper1.Text, window.Stopper2.Text, window.Stopper3.Text})
+        Assert.Equal({"300", "200"}, {window.Haba.Text, window.Tate.Text})
         Assert.Equal({"", ""}, {window.Magecen.Text, window.Mageend.Text})
         window.Close()
     End Sub
@@ -105,9 +107,13 @@ Public Class ShapeTests
         Assert.Equal("入力チェック", CloseModal(Sub() parallelogram = ShapeTests.Parallelogram("60", "100", "", "")))
         Assert.Equal("", parallelogram.Nagasa1.Text)
         parallelogram.Close()
+        Assert.Equal("入力チェック", CloseModal(Sub() parallelogram = ShapeTests.Parallelogram("60", "100", "200mm", "")))
+        parallelogram.Close()
         Dim trapezoid As Form4 = Nothing
         Assert.Equal("入力チェック", CloseModal(Sub() trapezoid = ShapeTests.Trapezoid("60", "", "100", "")))
         Assert.Equal("", trapezoid.Nagasa1.Text)
+        trapezoid.Close()
+        Assert.Equal("入力チェック", CloseModal(Sub() trapezoid = ShapeTests.Trapezoid("60", "10", "", "120mm")))
         trapezoid.Close()
         Dim halfRound As Form5 = Nothing
         Assert.Equal("入力チェック", CloseModal(Sub() halfRound = ShapeTests.HalfRound("1/4R", "D10", "300", "", "100")))
