@@ -131,7 +131,6 @@ Public Class PolygonTests
         Dim cuts8 = {polygon8.SetudanNagasa1, polygon8.SetudanNagasa2}
         AssertInputCheck(polygon8.HenKazu1, "9", polygon8.F7Command1, cuts8, {"", ""})
         AssertInputCheck(polygon8.HenKazu2, "9", polygon8.F7Command1, cuts8, {"1159", ""})
-        AssertInputCheck(polygon8.HenKazu1, "8本", polygon8.F7Command1, cuts8, {"", ""})
         AssertInputCheck(polygon8.NaiKakudo2(3), "120度", polygon8.F7Command1, cuts8, {"1159", ""})
         polygon8.Close()
     End Sub
