@@ -147,7 +147,7 @@ Partial Friend Class Form4
         End With
     End Sub
 
-    Private Sub YokoShort_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Chohen.Enter
+    Private Sub Chohen_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Chohen.Enter
         With Chohen
             .SelectionStart = 0
             .SelectionLength = Len(Chohen.Text)

@@ -222,7 +222,7 @@ Partial Friend Class Form7
 
     End Sub
 
-    Private Sub Form6_FormClosing( _
+    Private Sub Form7_FormClosing( _
 ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         Me.Dispose()      ' オブジェクト変数の参照を破棄する
     End Sub
