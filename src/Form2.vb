@@ -2,10 +2,8 @@ Option Strict Off
 Option Explicit On
 Friend Class Form2
 	Inherits System.Windows.Forms.Form
-  'Assamble 2-5
   Private Sub Form2_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
     ' KeyPreview lets the form see key presses before the focused text box does.
-    Me.KeyPreview = True
     Me.KeyPreview = True
     Me.ActiveControl = MageKakudo
   End Sub
@@ -20,7 +18,6 @@ Friend Class Form2
   End Sub
   Private Sub F2Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles F2Command1.Click
     '計算ボタン
-    'Assamble 2-7
 
     If Val(MageKakudo.Text) = 0 Or Val(KaburiSita.Text) = 0 Or Val(KaburiNaname.Text) = 0 Or Not IsNumeric(MageKakudo.Text) Or Not IsNumeric(KaburiSita.Text) Or Not IsNumeric(KaburiNaname.Text) Then
       MsgBox("入力値が正しくありません", , "入力チェック")
@@ -73,7 +70,6 @@ Friend Class Form2
     Me.Close()
   End Sub
   Private Sub Form2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-    'Assamble 2-30
     Call Me.Dispose()
 
   End Sub
