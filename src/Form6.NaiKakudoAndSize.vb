@@ -9,7 +9,6 @@ Partial Friend Class Form6
     ''' indices 1 to 5 must exist in the array.
     ''' </summary>
     Private Sub NaiKakudo2_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NaiKakudo2.Enter
-        Dim Index As Short = NaiKakudo2.GetIndex(eventSender)
         '入ったらテキストを全部表示して入力しやすいようにする
 
         NaiKakudo2(1).SelectionStart = 0
@@ -33,7 +32,6 @@ Partial Friend Class Form6
     ''' Same as NaiKakudo2_Enter, for the NaiKakudo3 boxes.
     ''' </summary>
     Private Sub NaiKakudo3_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NaiKakudo3.Enter
-        Dim Index As Short = NaiKakudo3.GetIndex(eventSender)
         '入ったらテキストを全部表示して入力しやすいようにする
 
         NaiKakudo3(1).SelectionStart = 0

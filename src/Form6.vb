@@ -435,7 +435,6 @@ Partial Friend Class Form6
 	End Sub
 	
 	Private Sub HenNagasa1_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles HenNagasa1.Enter
-		Dim Index As Short = HenNagasa1.GetIndex(eventSender)
 		
 		' The selection is set in all five boxes of the group, not only in the box that was
 		' entered.
@@ -453,7 +452,6 @@ Partial Friend Class Form6
 	End Sub
 	
 	Private Sub HenNagasa2_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles HenNagasa2.Enter
-		Dim Index As Short = HenNagasa2.GetIndex(eventSender)
 		
 		HenNagasa2(1).SelectionStart = 0
 		HenNagasa2(1).SelectionLength = Len(HenNagasa2(1).Text)
@@ -469,7 +467,6 @@ Partial Friend Class Form6
 	End Sub
 	
 	Private Sub HenNagasa3_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles HenNagasa3.Enter
-		Dim Index As Short = HenNagasa3.GetIndex(eventSender)
 		
 		HenNagasa3(1).SelectionStart = 0
 		HenNagasa3(1).SelectionLength = Len(HenNagasa3(1).Text)
@@ -485,7 +482,6 @@ Partial Friend Class Form6
 	End Sub
 	
 	Private Sub NaiKakudo1_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NaiKakudo1.Enter
-		Dim Index As Short = NaiKakudo1.GetIndex(eventSender)
 		
 		NaiKakudo1(1).SelectionStart = 0
 		NaiKakudo1(1).SelectionLength = Len(NaiKakudo1(1).Text)

@@ -280,7 +280,6 @@ ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
     End Sub
 
     Private Sub HenNagasa1_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles HenNagasa1.Enter
-        Dim Index As Short = HenNagasa1.GetIndex(eventSender)
         ' Every box in the array gets its text selected, whichever one received focus.
         HenNagasa1(1).SelectionStart = 0
         HenNagasa1(1).SelectionLength = Len(HenNagasa1(1).Text)
@@ -300,7 +299,6 @@ ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         HenNagasa1(8).SelectionLength = Len(HenNagasa1(8).Text)
     End Sub
     Private Sub HenNagasa2_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles HenNagasa2.Enter
-        Dim Index As Short = HenNagasa2.GetIndex(eventSender)
         HenNagasa2(1).SelectionStart = 0
         HenNagasa2(1).SelectionLength = Len(HenNagasa2(1).Text)
         HenNagasa2(2).SelectionStart = 0
@@ -319,7 +317,6 @@ ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         HenNagasa2(8).SelectionLength = Len(HenNagasa2(8).Text)
     End Sub
     Private Sub NaiKakudo1_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NaiKakudo1.Enter
-        Dim Index As Short = NaiKakudo1.GetIndex(eventSender)
         NaiKakudo1(1).SelectionStart = 0
         NaiKakudo1(1).SelectionLength = Len(NaiKakudo1(1).Text)
         NaiKakudo1(2).SelectionStart = 0
@@ -338,7 +335,6 @@ ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         NaiKakudo1(8).SelectionLength = Len(NaiKakudo1(8).Text)
     End Sub
     Private Sub NaiKakudo2_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NaiKakudo2.Enter
-        Dim Index As Short = NaiKakudo2.GetIndex(eventSender)
         NaiKakudo2(1).SelectionStart = 0
         NaiKakudo2(1).SelectionLength = Len(NaiKakudo2(1).Text)
         NaiKakudo2(2).SelectionStart = 0

@@ -30,10 +30,6 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
             AddHandler control.Enter, AddressOf ControlEnter
         End Sub
 
-        Public Function GetIndex(ByVal control As T) As Short
-            Return controls.First(Function(pair) pair.Value Is control).Key
-        End Function
-
         Private Sub ControlEnter(ByVal sender As Object, ByVal e As EventArgs)
             RaiseEvent Enter(sender, e)
         End Sub
