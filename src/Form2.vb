@@ -37,8 +37,8 @@ Friend Class Form2
         GapSita.Text = CDbl(KaburiNaname.Text) / Math.Sin(CDbl(MageKakudo.Text) * 3.1416 / 180) - CDbl(KaburiSita.Text) / Math.Tan(CDbl(MageKakudo.Text) * 3.1416 / 180)
         GapNaname.Text = CDbl(KaburiSita.Text) / Math.Sin(CDbl(MageKakudo.Text) * 3.1416 / 180) - CDbl(KaburiNaname.Text) / Math.Tan(CDbl(MageKakudo.Text) * 3.1416 / 180)
       Else
-        GapSita.Text = CDbl(KaburiSita.Text) / Math.Tan(CDbl((180 - MageKakudo.Text)) * 3.1416 / 180) + CDbl(KaburiNaname.Text) / Math.Sin(CDbl((180 - MageKakudo.Text)) * 3.1416 / 180)
-        GapNaname.Text = CDbl(KaburiSita.Text) / Math.Sin(CDbl((180 - MageKakudo.Text)) * 3.1416 / 180) + CDbl(KaburiNaname.Text) / Math.Tan(CDbl((180 - MageKakudo.Text)) * 3.1416 / 180)
+        GapSita.Text = CDbl(KaburiSita.Text) / Math.Tan(CDbl(180 - MageKakudo.Text) * 3.1416 / 180) + CDbl(KaburiNaname.Text) / Math.Sin(CDbl(180 - MageKakudo.Text) * 3.1416 / 180)
+        GapNaname.Text = CDbl(KaburiSita.Text) / Math.Sin(CDbl(180 - MageKakudo.Text) * 3.1416 / 180) + CDbl(KaburiNaname.Text) / Math.Tan(CDbl(180 - MageKakudo.Text) * 3.1416 / 180)
       End If
 
     End If

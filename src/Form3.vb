@@ -96,21 +96,21 @@ Friend Class Form3
     ''' </summary>
     Private Sub Kakudo_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Kakudo.Enter
         Kakudo.SelectionStart = 0
-        Kakudo.SelectionLength = Len((Kakudo.Text))
+        Kakudo.SelectionLength = Len(Kakudo.Text)
     End Sub
 
     Private Sub Tate_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Tate.Enter
         Tate.SelectionStart = 0
-        Tate.SelectionLength = Len((Tate.Text))
+        Tate.SelectionLength = Len(Tate.Text)
     End Sub
 
     Private Sub YokoLong_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles YokoLong.Enter
         YokoLong.SelectionStart = 0
-        YokoLong.SelectionLength = Len((YokoLong.Text))
+        YokoLong.SelectionLength = Len(YokoLong.Text)
     End Sub
 
     Private Sub YokoShort_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles YokoShort.Enter
         YokoShort.SelectionStart = 0
-        YokoShort.SelectionLength = Len((YokoShort.Text))
+        YokoShort.SelectionLength = Len(YokoShort.Text)
     End Sub
 End Class

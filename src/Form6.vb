@@ -31,11 +31,9 @@ Partial Friend Class Form6
 		Dim Tan1(5) As Double
 		Dim Kokei1(5) As Double
 		Dim Nagasa1(5) As Double
-		' These arrays are Object rather than Double. Their arithmetic is resolved at run time
-		' under Option Strict Off.
-		Dim Tan2(5) As Object
-		Dim Kokei2(5) As Object
-		Dim Nagasa2(5) As Object
+		Dim Tan2(5) As Double
+		Dim Kokei2(5) As Double
+		Dim Nagasa2(5) As Double
 		Dim Tan3(5) As Double
 		Dim Kokei3(5) As Double
 		Dim Nagasa3(5) As Double
@@ -99,7 +97,7 @@ Partial Friend Class Form6
 				Kokei1(IX) = (CDbl(MageKakudo1(IX).Text) * 3.1416 * (L + d)) / 360
 			Next IX
 			' The first side counts only half its length, minus one tangent, plus its arc.
-			Nagasa1(1) = (CDbl(HenNagasa1(1).Text)) / 2 - Tan1(1) + Kokei1(1)
+			Nagasa1(1) = CDbl(HenNagasa1(1).Text) / 2 - Tan1(1) + Kokei1(1)
 			For IX = 2 To CInt(HenKazu1.Text)
 				' Each later side loses the tangents on both of its ends, gains its own arc, and
 				' loses a further 1.
@@ -121,11 +119,11 @@ Partial Friend Class Form6
 			' summed arcs. For one 90-degree side of 300 with 40 and 13, that is 300 − 66 + 41.6 =
 			' 275.6.
 			SetudanNagasa1.Text = CStr(L1 - ((L2 * 2) - L3))
-			Stopper1(1).Text = CStr((Val(SetudanNagasa1.Text)) - Nagasa1(1))
+			Stopper1(1).Text = CStr(Val(SetudanNagasa1.Text) - Nagasa1(1))
 			For IX = 2 To CInt(HenKazu1.Text)
 				' Each stopper depends on the one before it, so the stoppers must be filled in
 				' ascending order.
-				Stopper1(IX).Text = CStr((Val(Stopper1(IX - 1).Text)) - Nagasa1(IX))
+				Stopper1(IX).Text = CStr(Val(Stopper1(IX - 1).Text) - Nagasa1(IX))
 			Next IX
 			' Rounding to whole numbers comes last, after every stopper has been worked out from
 			' the unrounded figures.
@@ -185,7 +183,7 @@ Partial Friend Class Form6
 				Tan2(IX) = Math.Tan(CDbl(MageKakudo2(IX).Text) / 2 * 3.1416 / 180) * (L / 2 + d)
 				Kokei2(IX) = (CDbl(MageKakudo2(IX).Text) * 3.1416 * (L + d)) / 360
 			Next IX
-			Nagasa2(1) = (CDbl(HenNagasa2(1).Text)) / 2 - Tan2(1) + Kokei2(1)
+			Nagasa2(1) = CDbl(HenNagasa2(1).Text) / 2 - Tan2(1) + Kokei2(1)
 			For IX = 2 To CInt(HenKazu2.Text)
 				Nagasa2(IX) = CDbl(HenNagasa2(IX).Text) - (Tan2(IX - 1) + Tan2(IX)) + Kokei2(IX) _
 					- 1
@@ -202,9 +200,9 @@ Partial Friend Class Form6
 				L4 = L4 + Nagasa2(IX)
 			Next IX
 			SetudanNagasa2.Text = CStr(L1 - ((L2 * 2) - L3))
-			Stopper2(1).Text = CStr((Val(SetudanNagasa2.Text)) - Nagasa2(1))
+			Stopper2(1).Text = CStr(Val(SetudanNagasa2.Text) - Nagasa2(1))
 			For IX = 2 To CInt(HenKazu2.Text)
-				Stopper2(IX).Text = CStr((Val(Stopper2(IX - 1).Text)) - Nagasa2(IX))
+				Stopper2(IX).Text = CStr(Val(Stopper2(IX - 1).Text) - Nagasa2(IX))
 			Next IX
 			SetudanNagasa2.Text = CDbl(SetudanNagasa2.Text).ToString("#####")
 			For IX = 1 To CInt(HenKazu2.Text)
@@ -259,7 +257,7 @@ Partial Friend Class Form6
 				Tan3(IX) = Math.Tan(CDbl(MageKakudo3(IX).Text) / 2 * 3.1416 / 180) * (L / 2 + d)
 				Kokei3(IX) = (CDbl(MageKakudo3(IX).Text) * 3.1416 * (L + d)) / 360
 			Next IX
-			Nagasa3(1) = (CDbl(HenNagasa3(1).Text)) / 2 - Tan3(1) + Kokei3(1)
+			Nagasa3(1) = CDbl(HenNagasa3(1).Text) / 2 - Tan3(1) + Kokei3(1)
 			For IX = 2 To CInt(HenKazu3.Text)
 				Nagasa3(IX) = CDbl(HenNagasa3(IX).Text) - (Tan3(IX - 1) + Tan3(IX)) + Kokei3(IX) _
 					- 1
@@ -276,9 +274,9 @@ Partial Friend Class Form6
 				L4 = L4 + Nagasa3(IX)
 			Next IX
 			SetudanNagasa3.Text = CStr(L1 - ((L2 * 2) - L3))
-			Stopper3(1).Text = CStr((Val(SetudanNagasa3.Text)) - Nagasa3(1))
+			Stopper3(1).Text = CStr(Val(SetudanNagasa3.Text) - Nagasa3(1))
 			For IX = 2 To CInt(HenKazu3.Text)
-				Stopper3(IX).Text = CStr((Val(Stopper3(IX - 1).Text)) - Nagasa3(IX))
+				Stopper3(IX).Text = CStr(Val(Stopper3(IX - 1).Text) - Nagasa3(IX))
 			Next IX
 			SetudanNagasa3.Text = CDbl(SetudanNagasa3.Text).ToString("#####")
 			For IX = 1 To CInt(HenKazu3.Text)
