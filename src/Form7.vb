@@ -1,9 +1,6 @@
 Partial Friend Class Form7
     Inherits System.Windows.Forms.Form
 
-#Region "Windows フォーム デザイナで生成されたコード "
-#End Region
-
     Private Sub Form7_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
         ‘フォームのキープレビュー
